@@ -90,13 +90,7 @@ Public Class frmMain
     ''' </summary>
     Private Function GetMd5HashFile(ByVal md5Hash As MD5, ByVal input As String) As String
 
-        Dim accessCheck = System.IO.File.GetAccessControl(input)
-
         Dim fs = Nothing
-
-        Dim ac As System.Security.AccessControl.FileSecurity
-
-        ac = System.IO.File.GetAccessControl(input)
 
         Try
 
