@@ -6,12 +6,12 @@ Module Module1
 
 		Dim appkey, Appkey2 As RegistryKey
 
-		appkey = Registry.ClassesRoot.CreateSubKey("*\\shell\\DrataLor")
+		appkey = Registry.ClassesRoot.CreateSubKey("*\shell\DrataLor")
 
 		' Empty name sets the default value: the menu text.
 		appkey.SetValue("", "Get MD5 Hash")
 
-		Appkey2 = Registry.ClassesRoot.CreateSubKey("*\\shell\\DrataLor\\command")
+		Appkey2 = Registry.ClassesRoot.CreateSubKey("*\shell\DrataLor\command")
 
 		Appkey2.SetValue("", System.Windows.Forms.Application.ExecutablePath & " %1")
 
@@ -20,7 +20,7 @@ Module Module1
 	Friend Sub delReg()
 
 		' Throws if the entry was never added.
-		Registry.ClassesRoot.DeleteSubKeyTree("*\\shell\\DrataLor")
+		Registry.ClassesRoot.DeleteSubKeyTree("*\shell\DrataLor")
 
 	End Sub
 
