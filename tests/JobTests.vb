@@ -1,0 +1,95 @@
+Imports System.Collections.ObjectModel
+Imports System.Drawing
+Imports System.Reflection
+Imports Microsoft.Win32
+
+Public Class JobTests
+    Implements IDisposable
+
+    Private Const abcHash As String = "900150983cd24fb0d6963f7d28e17f72"
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly abcFile As String = Path.Combine(dir, "a b.txt")
+
+    Public Sub New()
+        Directory.CreateDirectory(dir)
+        File.WriteAllText(abcFile, "abc")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(dir, True)
+    End Sub
+
+    ' Shows frmMain as the program starts it, with these command-line arguments.
+    Private Function StartMain(ParamArray args As String()) As MD5Hasher.frmMain
+        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance) _
+            .SetValue(MD5Hasher.My.MyProject.Application, New ReadOnlyCollection(Of String)(args))
+        Dim form As New MD5Hasher.frmMain
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub HashesAFileWhosePathWasSplitAtItsSpaces()
+        Dim form = StartMain(Path.Combine(dir, "a"), "b.txt")
+        Assert.Equal("MD5 Hasher - Fabrikam Tools - V0.72", form.Text)
+        Assert.Equal(abcFile, form.txtFilePath.Text)
+        Assert.Equal(abcHash, form.txtMD5.Text)
+        form.cmdClose.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub MissingFileClosesTheProgram()
+        Assert.True(StartMain(Path.Combine(dir, "none.txt")).IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ComparesTheCopiedHashWithTheClipboard()
+        Dim form = StartMain(abcFile)
+        form.cmdCopy.PerformClick()
+        Assert.Equal(abcHash, Clipboard.GetText())
+        form.cmdCompareHash.PerformClick()
+        Assert.Equal(abcHash, form.txtCompare.Text)
+        Assert.True(form.lblMatch.Visible)
+        Assert.True(form.lblClip.Visible)
+        Assert.Equal(MD5Hasher.My.Resources.tick.GetPixel(0, 0), CType(form.picMain.Image, Bitmap).GetPixel(0, 0))
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TypedHashMatchesOnlyWhenEqual()
+        Clipboard.SetText("not a hash")
+        Dim form = StartMain(abcFile)
+        form.txtCompare.Text = abcHash.ToUpper()
+        Assert.False(form.lblMatch.Visible)
+        Assert.Equal(MD5Hasher.My.Resources.cross.GetPixel(0, 0), CType(form.picMain.Image, Bitmap).GetPixel(0, 0))
+        form.txtCompare.Text = abcHash
+        Assert.True(form.lblMatch.Visible)
+        Assert.False(form.lblClip.Visible)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RegistryEntryIsAddedAndRemoved()
+        Dim settings As New MD5Hasher.config
+        settings.Show()
+        settings.cmdRegAdd.PerformClick()
+        Using key = Registry.ClassesRoot.OpenSubKey("*\shell\DrataLor")
+            Assert.Equal("Get MD5 Hash", key.GetValue(""))
+            Assert.Equal(Application.ExecutablePath & " %1", key.OpenSubKey("command").GetValue(""))
+        End Using
+        settings.cmdRegDel.PerformClick()
+        Assert.Null(Registry.ClassesRoot.OpenSubKey("*\shell\DrataLor"))
+        settings.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheVersion()
+        Dim about As New MD5Hasher.frmAbout
+        about.Show()
+        Assert.Equal("Version 0.72", about.lblVersion.Text)
+        about.cmdClose.PerformClick()
+        Assert.True(about.IsDisposed)
+    End Sub
+End Class
