@@ -9,6 +9,7 @@ Public Class JobTests
     Private Const abcHash As String = "900150983cd24fb0d6963f7d28e17f72"
     Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly abcFile As String = Path.Combine(dir, "a b.txt")
+    Private ReadOnly shortcut As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Microsoft", "Windows", "SendTo", "Get Hash Code.lnk")
 
     Public Sub New()
         Directory.CreateDirectory(dir)
@@ -81,6 +82,34 @@ Public Class JobTests
         End Using
         settings.cmdRegDel.PerformClick()
         Assert.Null(Registry.ClassesRoot.OpenSubKey("*\shell\DrataLor"))
+        settings.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SendToShortcutIsAddedAndAnExistingOneKept()
+        Dim settings As New MD5Hasher.config
+        settings.Show()
+        settings.cmdSendAdd.PerformClick()
+        Dim text = File.ReadAllText(shortcut)
+        File.Delete(shortcut)
+        Assert.Contains(Application.StartupPath & "\MD5Hasher.exe", text)
+        Assert.Contains("WorkingDirectory=" & Application.StartupPath, text)
+        File.WriteAllText(shortcut, "kept")
+        settings.cmdSendAdd.PerformClick()
+        text = File.ReadAllText(shortcut)
+        File.Delete(shortcut)
+        Assert.Equal("kept", text)
+        settings.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SendToShortcutIsRemovedAndNoneIsNoError()
+        Dim settings As New MD5Hasher.config
+        settings.Show()
+        settings.cmdSendAdd.PerformClick()
+        settings.cmdSendDel.PerformClick()
+        Assert.False(File.Exists(shortcut))
+        settings.cmdSendDel.PerformClick()
         settings.Close()
     End Sub
 
