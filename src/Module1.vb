@@ -10,10 +10,13 @@ Module Module1
 
 		' Empty name sets the default value: the menu text.
 		appkey.SetValue("", "Get MD5 Hash")
+		appkey.Close()
 
 		Appkey2 = Registry.ClassesRoot.CreateSubKey("*\shell\DrataLor\command")
 
-		Appkey2.SetValue("", System.Windows.Forms.Application.ExecutablePath & " %1")
+		' Both are quoted, so paths with spaces stay whole.
+		Appkey2.SetValue("", """" & System.Windows.Forms.Application.ExecutablePath & """ ""%1""")
+		Appkey2.Close()
 
 	End Sub
 

@@ -78,7 +78,7 @@ Public Class JobTests
         settings.cmdRegAdd.PerformClick()
         Using key = Registry.ClassesRoot.OpenSubKey("*\shell\DrataLor")
             Assert.Equal("Get MD5 Hash", key.GetValue(""))
-            Assert.Equal(Application.ExecutablePath & " %1", key.OpenSubKey("command").GetValue(""))
+            Assert.Equal("""" & Application.ExecutablePath & """ ""%1""", key.OpenSubKey("command").GetValue(""))
         End Using
         settings.cmdRegDel.PerformClick()
         Assert.Null(Registry.ClassesRoot.OpenSubKey("*\shell\DrataLor"))
