@@ -99,13 +99,14 @@ Public Class frmMain
 
         Catch ex As Exception
 
-            MsgBox("That file is currently in use, so a hash cannot be calculated.", MsgBoxStyle.OkOnly, "File In Use")
-            Me.Close()
+            ' analyseFile shows that the file is in use and closes the form.
+            Return ""
 
         End Try
 
         ' Compute the hash of the file stream.
         Dim data As Byte() = md5Hash.ComputeHash(fs)
+        fs.Close()
 
         ' Create a new Stringbuilder to collect the bytes
         ' and create a string.
@@ -133,6 +134,7 @@ Public Class frmMain
         Try
             Clipboard.SetText(txtMD5.Text)
         Catch
+            MsgBox("Eeeek there was a problem doing that", MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub

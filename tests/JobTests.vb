@@ -1,5 +1,6 @@
 Imports System.Collections.ObjectModel
 Imports System.Drawing
+Imports System.Linq
 Imports System.Reflection
 Imports Microsoft.Win32
 
@@ -41,8 +42,22 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub MissingFileClosesTheProgram()
+    Public Sub MissingOrLockedFileClosesTheProgram()
         Assert.True(StartMain(Path.Combine(dir, "none.txt")).IsDisposed)
+        ' A locked file gives one "File In Use" box, which the timer closes.
+        Dim boxes As New List(Of String)
+        Dim timer As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler timer.Tick, Sub()
+                                   For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) TypeOf f IsNot MD5Hasher.frmMain).ToList()
+                                       boxes.Add(box.Text)
+                                       box.Close()
+                                   Next
+                               End Sub
+        Using New FileStream(abcFile, FileMode.Open, FileAccess.Read, FileShare.None)
+            Assert.True(StartMain(abcFile).IsDisposed)
+        End Using
+        timer.Dispose()
+        Assert.Equal({"File In Use"}, boxes)
     End Sub
 
     <Fact>
