@@ -161,9 +161,8 @@ Public Class frmMain
 
     Private Function compareHash(ByVal val1 As String, ByVal val2 As String)
 
-        ' The strings are compared with =, so with the default binary comparison a hash in upper
-        ' case or with extra spaces does not match.
-        If val1 = val2 Then
+        ' Case and surrounding spaces are ignored, so a hash published in upper case matches.
+        If LCase(Trim(val1)) = LCase(Trim(val2)) Then
             Return True
         Else
             Return False

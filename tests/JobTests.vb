@@ -77,7 +77,7 @@ Public Class JobTests
     Public Sub TypedHashMatchesOnlyWhenEqual()
         Clipboard.SetText("not a hash")
         Dim form = StartMain(abcFile)
-        form.txtCompare.Text = abcHash.ToUpper()
+        form.txtCompare.Text = abcHash.Substring(1)
         Assert.False(form.lblMatch.Visible)
         Assert.Equal(MD5Hasher.My.Resources.cross.GetPixel(0, 0), CType(form.picMain.Image, Bitmap).GetPixel(0, 0))
         form.txtCompare.Text = abcHash
