@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class config
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdRegAdd.Click
+    Private Sub cmdRegAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdRegAdd.Click
         Try
             ' Every exception shows the same message; its details are dropped.
             addReg()
