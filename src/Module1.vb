@@ -4,19 +4,19 @@ Module Module1
 
 	Friend Sub addReg()
 
-		Dim appkey, Appkey2 As RegistryKey
+		Dim menuKey, commandKey As RegistryKey
 
-		appkey = Registry.ClassesRoot.CreateSubKey("*\shell\DrataLor")
+		menuKey = Registry.ClassesRoot.CreateSubKey("*\shell\DrataLor")
 
 		' Empty name sets the default value: the menu text.
-		appkey.SetValue("", "Get MD5 Hash")
-		appkey.Close()
+		menuKey.SetValue("", "Get MD5 Hash")
+		menuKey.Close()
 
-		Appkey2 = Registry.ClassesRoot.CreateSubKey("*\shell\DrataLor\command")
+		commandKey = Registry.ClassesRoot.CreateSubKey("*\shell\DrataLor\command")
 
 		' Both are quoted, so paths with spaces stay whole.
-		Appkey2.SetValue("", """" & System.Windows.Forms.Application.ExecutablePath & """ ""%1""")
-		Appkey2.Close()
+		commandKey.SetValue("", """" & System.Windows.Forms.Application.ExecutablePath & """ ""%1""")
+		commandKey.Close()
 
 	End Sub
 
