@@ -13,23 +13,23 @@ Public Class config
     End Sub
 
     Private Sub cmdSendAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendAdd.Click
-        ' wsh and shrtcut are late bound, so their members resolve only at run time.
-        Dim wsh As Object, _sObjDesktop As String, shrtcut As Object
+        ' wsh and shortcut are late bound, so their members resolve only at run time.
+        Dim wsh As Object, sendToFolder As String, shortcut As Object
         Try
 
             wsh = CreateObject("WScript.Shell")
-            _sObjDesktop = CStr(wsh.SpecialFolders.Item("SendTo"))
+            sendToFolder = CStr(wsh.SpecialFolders.Item("SendTo"))
             ' An existing shortcut is kept as is, so its target is not updated if the program has
             ' moved.
-            If Not File.Exists(_sObjDesktop & "\Get Hash Code.lnk") Then
+            If Not File.Exists(sendToFolder & "\Get Hash Code.lnk") Then
 
                 ' CreateShortcut only builds the link in memory; nothing is written until Save.
-                shrtcut = wsh.CreateShortcut(_sObjDesktop & "\Get Hash Code.lnk")
-                shrtcut.TargetPath = Application.StartupPath & "\MD5Hasher.exe"
-                shrtcut.WindowStyle = 2
-                shrtcut.Description = "Use Northwind Labs' MD5Hasher"
-                shrtcut.WorkingDirectory = Application.StartupPath
-                shrtcut.Save()
+                shortcut = wsh.CreateShortcut(sendToFolder & "\Get Hash Code.lnk")
+                shortcut.TargetPath = Application.StartupPath & "\MD5Hasher.exe"
+                shortcut.WindowStyle = 2
+                shortcut.Description = "Use Northwind Labs' MD5Hasher"
+                shortcut.WorkingDirectory = Application.StartupPath
+                shortcut.Save()
             End If
         Catch ex As Exception
             MsgBox("Eeeek there was a problem doing that", MsgBoxStyle.Critical, "Error")
@@ -49,14 +49,14 @@ Public Class config
 
     Private Sub cmdSendDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendDel.Click
 
-        Dim wsh As Object, _sObjDesktop As String
+        Dim wsh As Object, shortcutPath As String
         wsh = CreateObject("WScript.Shell")
-        _sObjDesktop = CStr(wsh.SpecialFolders.Item("SendTo")) & "\Get Hash Code.lnk"
+        shortcutPath = CStr(wsh.SpecialFolders.Item("SendTo")) & "\Get Hash Code.lnk"
 
         ' With no shortcut present, nothing happens and no message is shown.
-        If File.Exists(_sObjDesktop) Then
+        If File.Exists(shortcutPath) Then
             Try
-                File.Delete(_sObjDesktop)
+                File.Delete(shortcutPath)
             Catch ex As Exception
                 MsgBox("Eeeek there was a problem doing that", MsgBoxStyle.Critical, "Error")
             End Try
