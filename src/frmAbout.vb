@@ -8,7 +8,7 @@ Public Class frmAbout
 
     Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The designer text ends in a space, so this yields "Version 0.72".
-        lblVersion.Text = lblVersion.Text & "0.72"
+        lblVersion.Text = lblVersion.Text & frmMain.versionNumber
 
     End Sub
 
