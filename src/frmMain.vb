@@ -90,7 +90,7 @@ Public Class frmMain
     ''' </summary>
     Private Function GetMd5HashFile(ByVal md5Hash As MD5, ByVal input As String) As String
 
-        Dim fs = Nothing
+        Dim fs As System.IO.FileStream = Nothing
 
         Try
 
