@@ -4,7 +4,7 @@ Imports System.Linq
 Imports System.Reflection
 Imports Microsoft.Win32
 
-Public Class JobTests
+Public Class MD5HasherTests
     Implements IDisposable
 
     Private Const abcHash As String = "900150983cd24fb0d6963f7d28e17f72"
